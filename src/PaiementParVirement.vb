@@ -1,0 +1,3 @@
+Public Class PaiementParVirement
+
+End Class
