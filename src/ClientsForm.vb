@@ -1,0 +1,3 @@
+Public Class ClientsForm
+    Inherits System.Windows.Forms.Form
+End Class

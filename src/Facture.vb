@@ -1,0 +1,3 @@
+Public Class Facture
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class NoteC
+    Inherits System.Windows.Forms.Form
+End Class

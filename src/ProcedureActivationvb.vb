@@ -1,0 +1,3 @@
+Public Class ProcedureActivationvb
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class SuiteEncodage
+    Inherits System.Windows.Forms.Form
+End Class
