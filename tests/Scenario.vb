@@ -41,6 +41,29 @@ Public MustInherit Class Scenario
         F.Button1.PerformClick()
     End Sub
 
+    ''' <summary>Creates clients through the Clients menu, as Saisir fills them.</summary>
+    Protected Sub CreerClients(ByVal P As Principale, ByVal ParamArray Noms As String())
+        Sur(Of ClientsForm)(
+            Sub(F)
+                For Each Nom In Noms
+                    F.BtNouveau.PerformClick()
+                    Saisir(F, Nom)
+                    F.BtSauver.PerformClick()
+                Next
+                F.BtQuitter.PerformClick()
+            End Sub)
+        P.ClientToolStripMenuItem.PerformClick()
+    End Sub
+
+    Protected Shared Sub Saisir(ByVal F As ClientsForm, ByVal Nom As String)
+        F.TLibInt.Text = Nom
+        F.TDenSoc.Text = Nom & " SA"
+        F.TAdresse1.Text = "Rue " & Nom
+        F.TAdresse2.Text = "1000 Bruxelles"
+        F.TPays.Text = "Belgique"
+        F.TTVA.Text = "BE " & Nom
+    End Sub
+
     ''' <summary>
     ''' The lines of a data file, named as the program names it under its folder, trimmed: PrintLine
     ''' writes a number with a space on each side.
