@@ -64,6 +64,61 @@ Public MustInherit Class Scenario
         F.TTVA.Text = "BE " & Nom
     End Sub
 
+    Protected Sub CreerArticle(ByVal P As Principale, ByVal LibInt As String, ByVal Article As String, ByVal Prix As String)
+        Sur(Of Tarifs)(
+            Sub(F)
+                F.BtTarifsGen.PerformClick()
+                F.BtNouveauGen.PerformClick()
+                F.LibIntTarif.Text = LibInt
+                F.ArticleTarif.Text = Article
+                F.PrixArticleTarif.Text = Prix
+                F.BtSauver.PerformClick()
+                F.BtQuitter.PerformClick()
+            End Sub)
+        P.TarifsToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Stores a slip for the client through the Encodages menu, dated today, with manual lines
+    ''' given as description, quantity and unit price, one after the other.
+    ''' </summary>
+    Protected Sub Encoder(ByVal P As Principale, ByVal Client As String, ByVal Awb As String, ByVal ParamArray Lignes As String())
+        Sur(Of ChoixClientEncodage)(Sub(F) F.CbClients.SelectedItem = Client)
+        Repondre(Date.Today.ToString("d"), Awb)
+        Sur(Of Encodage)(
+            Sub(F)
+                Dim Boutons = {F.ButLigne1, F.ButLigne2, F.ButLigne3, F.ButLigne4}
+                For I = 0 To Lignes.Length \ 3 - 1
+                    Boutons(I).PerformClick()
+                Next
+                F.Button3.PerformClick()
+            End Sub)
+        For I = 0 To Lignes.Length \ 3 - 1
+            Repondre("R" & (I + 1), Lignes(3 * I), Lignes(3 * I + 1), Lignes(3 * I + 2))
+        Next
+        Sur(Of SuiteEncodage)(Sub(F) F.BtSauver.PerformClick())
+        Repondre("Non", "Oui")
+        P.EncodageDePrestationsToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>The records of a client's .enc, read back as the program reads them.</summary>
+    Friend Function Enregistrements(ByVal Client As String) As List(Of StructEncodage)
+        Dim Liste As New List(Of StructEncodage)
+        Dim Enr As StructEncodage
+        FileOpen(9, Path.Combine(Dossier, "Encodages", Client & ".enc"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Enr))
+        For I = 1 To (LOF(9) + Len(Enr) - 1) \ Len(Enr)
+            FileGet(9, Enr, I)
+            Liste.Add(Enr)
+        Next
+        FileClose(9)
+        Return Liste
+    End Function
+
+    ''' <summary>A fixed-length field as text: FilePut pads with spaces, or with NULs when the field is empty.</summary>
+    Protected Shared Function Net(ByVal Champ As String) As String
+        Return Champ.Replace(vbNullChar, "").Trim()
+    End Function
+
     ''' <summary>
     ''' The lines of a data file, named as the program names it under its folder, trimmed: PrintLine
     ''' writes a number with a space on each side.
