@@ -18,30 +18,11 @@ Public Class ClientsForm
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' Lists the active clients. ListCli.tsf holds four lines per client: LibInt, NumCli, DCre,
-    ''' Etat; a deleted client keeps its lines with Etat False.
-    ''' </summary>
     Private Sub ChargerListe()
-        Dim LInfoCli As StructListCli
         ListClients.Items.Clear()
-        If FileLen(ListCli) = 0 Then Exit Sub
-        Try
-            FileOpen(1, ListCli, OpenMode.Input)
-            Do
-                LInfoCli.LibInt = LineInput(1)
-                LInfoCli.NumCli = LineInput(1)
-                LInfoCli.DCre = LineInput(1)
-                LInfoCli.Etat = LineInput(1)
-                If LInfoCli.Etat = True Then
-                    ListClients.Items.Add(LInfoCli.LibInt)
-                End If
-            Loop While EOF(1) = False
-            FileClose(1)
-        Catch ex As Exception
-            MsgBox("Accès au fichier ListCli.tsf en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
-            FileClose(1)
-        End Try
+        For Each Client In ClientsActifs()
+            ListClients.Items.Add(Client)
+        Next
     End Sub
 
     Private Sub BtNouveau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtNouveau.Click
