@@ -54,8 +54,8 @@ Public Class Principale
             FileClose(1)
         Catch ex As Exception
         End Try
-        ' The trial period counts from the licence file's creation day, as a day of the year
-        ' (1–366).
+        ' The licence file's creation day, as a day of the year (1–366); the trial period counts
+        ' from that day.
         DateLicence = File.GetCreationTime(FileLic).Date.DayOfYear
 
         'Ouverture du fichier ListCli.
@@ -119,9 +119,9 @@ Public Class Principale
 
         'Si en DEMO Et date du jour est sup. à 15 jours de la date de création du fichier Licence alors Activation.
         If TypeDeVersion = "demo" Then
-            ' Only day-of-year numbers are compared; the year is not. Example: file created on day
-            ' 100 gives the activation dialog from day 116 on.
-            If DateLicence + 15 < Date.Today.DayOfYear Then
+            ' Whole dates are compared, so the period runs across the turn of a year. Example: file
+            ' created on 20 December gives the activation dialog from 5 January on.
+            If File.GetCreationTime(FileLic).Date.AddDays(15) < Date.Today Then
                 Dim Fiche3 As New ProcedureActivationvb
                 Fiche3.ShowDialog()
             End If

@@ -26,4 +26,25 @@ Public Class ActivationTests
         P.Show()
         Assert.EndsWith("(Version de démonstration).", P.Text)
     End Sub
+
+    <Fact>
+    Public Sub LaDemonstrationFiniDemandeLActivationMemeUnAnPlusTard()
+        Dim P = Lancer()
+        P.Dispose()
+        Dim Fichier = Path.Combine(Dossier, "Default", "LicLic.tsf")
+        For Each Jours In {16, 360}
+            File.SetLastWriteTime(Fichier, Date.Today.AddDays(-Jours))
+            Sur(Of ProcedureActivationvb)(
+                Sub(F)
+                    Assert.StartsWith("La période de démonstration de 15 jours est terminée.", F.LabelInfo.Text)
+                    ' Closing this dialog ends the program: the test takes that handler off first.
+                    Dim Fin = GetType(ProcedureActivationvb).GetMethod("ProcedureActivationvb_FormClosing", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                    RemoveHandler F.FormClosing, DirectCast([Delegate].CreateDelegate(GetType(FormClosingEventHandler), F, Fin), FormClosingEventHandler)
+                    F.Close()
+                End Sub)
+            P = New Principale
+            P.Show()
+            P.Dispose()
+        Next
+    End Sub
 End Class
