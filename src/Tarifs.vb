@@ -344,7 +344,7 @@ Public Class Tarifs
                 FileOpen(1, TarifName, OpenMode.Append, OpenAccess.Write)
                 PrintLine(1, LInfoTarifs.LibInt)
                 PrintLine(1, LInfoTarifs.Article)
-                PrintLine(1, LInfoTarifs.Prix)
+                PrintLine(1, PrixArticleTarif.Text)
                 PrintLine(1, LInfoTarifs.Etat)
                 PrintLine(1, LInfoTarifs.Stock)
                 PrintLine(1, LInfoTarifs.Rupture)
@@ -568,7 +568,7 @@ Public Class Tarifs
         ' The list is rebuilt from the file so that the deleted label leaves ListTarifs.
         ListTarifs.Items.Clear()
 
-        If FileLen(TarifGen) = 0 Then ''Fichier vide.
+        If FileLen(TarifName) = 0 Then ''Fichier vide.
             MsgBox("Le tarif est vide.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
             BtTarifsGen.Enabled = True
             BtTarifsPart.Enabled = True
