@@ -285,6 +285,7 @@ Public Class Principale
                 LabelOkClients.Text = "OK"
             Catch
                 MsgBox("Problème lors de la copie de backup des fichiers, le dossier client peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+                FileClose(1)
                 LabelOkClients.Text = "NO"
                 LabelOkClients.ForeColor = Color.Red
             End Try
@@ -320,6 +321,7 @@ Public Class Principale
                 LabelOkTarifs.Text = "OK"
             Catch
                 MsgBox("Problème lors de la copie de backup des fichiers, le dossier tarifs peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+                FileClose(1)
                 LabelOkTarifs.Text = "NO"
                 LabelOkTarifs.ForeColor = Color.Red
             End Try
@@ -351,6 +353,7 @@ Public Class Principale
                 LabelOkEncodages.Text = "OK"
             Catch
                 MsgBox("Problème lors de la copie de backup des fichiers, le dossier Encodages peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+                FileClose(1)
                 LabelOkEncodages.Text = "NO"
                 LabelOkEncodages.ForeColor = Color.Red
             End Try
