@@ -7,13 +7,7 @@ Public Class BackupTests
         CreerClients(P, "Alpha")
         CreerArticle(P, "ART1", "Transport", "12.5")
         Encoder(P, "Alpha", "AWB-1", "Colis", "1", "10")
-        Sur(Of Facture)(
-            Sub(F)
-                F.CbClients.SelectedItem = "Alpha"
-                F.BtFacturer.PerformClick()
-                F.BtQuitter.PerformClick()
-            End Sub)
-        P.FacturationToolStripMenuItem.PerformClick()
+        Facturer(P, "Alpha")
         File.WriteAllText(Path.Combine(Dossier, "Facture", "2.ndc"), "")
         File.WriteAllText(Path.Combine(Dossier, "Facture", "1.sui"), "")
 

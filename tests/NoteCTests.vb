@@ -6,13 +6,7 @@ Public Class NoteCTests
         Dim P = Lancer()
         CreerClients(P, "Alpha")
         Encoder(P, "Alpha", "AWB-1", "Colis", "1", "10")
-        Sur(Of Facture)(
-            Sub(F)
-                F.CbClients.SelectedItem = "Alpha"
-                F.BtFacturer.PerformClick()
-                F.BtQuitter.PerformClick()
-            End Sub)
-        P.FacturationToolStripMenuItem.PerformClick()
+        Facturer(P, "Alpha")
 
         Sur(Of NoteC)(
             Sub(F)

@@ -6,13 +6,7 @@ Public Class OptionsTests
         Dim P = Lancer()
         CreerClients(P, "Alpha")
         Encoder(P, "Alpha", "AWB-1", "Colis", "1", "10")
-        Sur(Of Facture)(
-            Sub(F)
-                F.CbClients.SelectedItem = "Alpha"
-                F.BtFacturer.PerformClick()
-                F.BtQuitter.PerformClick()
-            End Sub)
-        P.FacturationToolStripMenuItem.PerformClick()
+        Facturer(P, "Alpha")
 
         Sur(Of Options)(
             Sub(F)
@@ -30,13 +24,7 @@ Public Class OptionsTests
         Assert.Equal(6.5, TVA)
 
         Encoder(P, "Alpha", "AWB-2", "Colis", "1", "100")
-        Sur(Of Facture)(
-            Sub(F)
-                F.CbClients.SelectedItem = "Alpha"
-                F.BtFacturer.PerformClick()
-                F.BtQuitter.PerformClick()
-            End Sub)
-        P.FacturationToolStripMenuItem.PerformClick()
+        Facturer(P, "Alpha")
         Assert.Equal({"100", "6,5", "106,5", "6,5"}, Lignes("Facture\2.fac").Skip(27).Take(4))
     End Sub
 

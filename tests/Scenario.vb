@@ -14,6 +14,8 @@ Public MustInherit Class Scenario
     Public Sub New()
         If Not Dossier.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("HOME doit être un dossier temporaire, pas " & Dossier)
         If Directory.Exists(Dossier) Then Directory.Delete(Dossier, True)
+        ' A new process starts without the user's details; the module keeps them between tests.
+        Utili = New Utilisateur
         Ui.Demarrer()
     End Sub
 
@@ -99,6 +101,17 @@ Public MustInherit Class Scenario
         Sur(Of SuiteEncodage)(Sub(F) F.BtSauver.PerformClick())
         Repondre("Non", "Oui")
         P.EncodageDePrestationsToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>Invoices the client's stored slips through the Facturations menu.</summary>
+    Protected Sub Facturer(ByVal P As Principale, ByVal Client As String)
+        Sur(Of Facture)(
+            Sub(F)
+                F.CbClients.SelectedItem = Client
+                F.BtFacturer.PerformClick()
+                F.BtQuitter.PerformClick()
+            End Sub)
+        P.FacturationToolStripMenuItem.PerformClick()
     End Sub
 
     ''' <summary>The records of a client's .enc, read back as the program reads them.</summary>
