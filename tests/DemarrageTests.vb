@@ -26,4 +26,15 @@ Public Class DemarrageTests
         Assert.Equal({"6,5", "20", "(Vide)", "1.2"}, Lignes("Default\Data.tsf"))
         Assert.Equal(6.5, TVA)
     End Sub
+
+    <Fact>
+    Public Sub LeMenuAidesOuvreLAide()
+        Dim P = Lancer()
+        Sur(Of Aide)(
+            Sub(F)
+                Assert.Equal("http://www.fictisoft.example/gf/aide/aide.html", AidePos)
+                F.Close()
+            End Sub)
+        P.AideToolStripMenuItem.PerformClick()
+    End Sub
 End Class
