@@ -3,7 +3,6 @@ Public Class CoorTests
 
     <Fact>
     Public Sub UnChampObligatoireVideEstRefuseSansRienEcrire()
-        Dim Fichier = Path.Combine(Dossier, "Default", "Coor.tsf")
         Repondre("Non")
         Sur(Of Coor)(
             Sub(F)
@@ -17,7 +16,7 @@ Public Class CoorTests
                     Champs(I).Text = ""
                     F.Button1.PerformClick()
                     Assert.Equal(Messages(I), Dernier())
-                    Assert.Equal(0, New FileInfo(Fichier).Length)
+                    Assert.Equal(0, New FileInfo(Path.Combine(Dossier, "Default", "Coor.tsf")).Length)
                     Assert.True(F.Visible)
                 Next
                 Remplir(F, "Ma Société", "Rue Haute 1", "1000 Bruxelles", "Belgique")

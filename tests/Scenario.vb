@@ -3,32 +3,43 @@ Imports Microsoft.VisualBasic.FileIO
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Each test starts on an empty data folder under the user's Documents, $HOME under Mono, which
-''' must then be a temporary folder: the folder is wiped first.
+''' Each test starts as a first start: the data folder that the program made under the user's
+''' Documents, $HOME under Mono, is wiped after each test. $HOME must then be a new temporary folder.
 ''' </summary>
 Public MustInherit Class Scenario
     Implements IDisposable
 
-    Protected ReadOnly Dossier As String = Path.Combine(SpecialDirectories.MyDocuments, "Global Fact")
+    ''' <summary>The program's data folder, as Principale_Load names it.</summary>
+    Protected ReadOnly Property Dossier As String
+        Get
+            Return DossierApp
+        End Get
+    End Property
 
     Public Sub New()
-        If Not Dossier.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("HOME doit être un dossier temporaire, pas " & Dossier)
-        If Directory.Exists(Dossier) Then Directory.Delete(Dossier, True)
+        If Not SpecialDirectories.MyDocuments.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("HOME doit être un dossier temporaire, pas " & SpecialDirectories.MyDocuments)
+        Effacer()
         ' A new process starts without the user's details; the module keeps them between tests.
         Utili = New Utilisateur
         Ui.Demarrer()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Terminer()
+        Try
+            Ui.Terminer()
+        Finally
+            Effacer()
+        End Try
     End Sub
 
-    ''' <summary>Starts the program; on a first start the rate is kept and the details are typed.</summary>
+    Private Shared Sub Effacer()
+        If DossierApp IsNot Nothing AndAlso Directory.Exists(DossierApp) Then Directory.Delete(DossierApp, True)
+    End Sub
+
+    ''' <summary>Starts the program for the first time: the rate is kept and the details are typed.</summary>
     Protected Function Lancer() As Principale
-        If Not Directory.Exists(Dossier) Then
-            Repondre("Non")
-            Sur(Of Coor)(Sub(F) Remplir(F, "Ma Société", "Rue Haute 1", "1000 Bruxelles", "Belgique"))
-        End If
+        Repondre("Non")
+        Sur(Of Coor)(Sub(F) Remplir(F, "Ma Société", "Rue Haute 1", "1000 Bruxelles", "Belgique"))
         Dim P As New Principale
         P.Show()
         Return P
