@@ -63,7 +63,7 @@ Public Class Facture
                             Ligne.Reference = Trim(Replace(Ligne.Reference, Chr(0), ""))
                             Ligne.Description = Trim(Ligne.Description)
                             Lignes.Add(Ligne)
-                            ListLignes.Items.Add(EncodageRead.DateOperation & " - " & Trim(EncodageRead.AWB) & " - " & Ligne.Reference & " - " & Ligne.Description & " : " & Ligne.Quantite & " x " & FormatNumber(Ligne.PU, 2) & " = " & FormatNumber(Ligne.Total, 2) & " €")
+                            ListLignes.Items.Add(EncodageRead.DateOperation & " - " & Trim(EncodageRead.AWB) & " - " & TexteLigne(Ligne))
                             HT = HT + Ligne.Total
                         End If
                     Next
@@ -81,9 +81,7 @@ Public Class Facture
             MsgBox("Il n'y a aucune prestation à facturer pour ce client.", MsgBoxStyle.Information, Version)
             Exit Sub
         End If
-        LabelHT.Text = "Total HTVA : " & FormatNumber(HT, 2) & " €"
-        LabelTVA.Text = "TVA (" & TVA & " %) : " & FormatNumber(MontantTva(HT), 2) & " €"
-        LabelTTC.Text = "Total TVAC : " & FormatNumber(HT + MontantTva(HT), 2) & " €"
+        AfficherTotaux(HT, LabelHT, LabelTVA, LabelTTC)
         BtFacturer.Enabled = True
     End Sub
 

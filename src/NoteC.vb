@@ -42,12 +42,10 @@ Public Class NoteC
         Dim HT As Double = 0
         ListLignes.Items.Clear()
         For Each Ligne In Lignes
-            ListLignes.Items.Add(Ligne.Reference & " - " & Ligne.Description & " : " & Ligne.Quantite & " x " & FormatNumber(Ligne.PU, 2) & " = " & FormatNumber(Ligne.Total, 2) & " €")
+            ListLignes.Items.Add(TexteLigne(Ligne))
             HT = HT + Ligne.Total
         Next
-        LabelHT.Text = "Total HTVA : " & FormatNumber(HT, 2) & " €"
-        LabelTVA.Text = "TVA (" & TVA & " %) : " & FormatNumber(MontantTva(HT), 2) & " €"
-        LabelTTC.Text = "Total TVAC : " & FormatNumber(HT + MontantTva(HT), 2) & " €"
+        AfficherTotaux(HT, LabelHT, LabelTVA, LabelTTC)
     End Sub
 
     ''' <summary>

@@ -64,6 +64,22 @@ Module Procedures
     End Function
 
     ''' <summary>
+    ''' A line of a slip or a document as the lists show it.
+    ''' </summary>
+    Public Function TexteLigne(ByVal Ligne As StructPreEncodage) As String
+        Return Trim(Ligne.Reference) & " - " & Trim(Ligne.Description) & " : " & Ligne.Quantite & " x " & FormatNumber(Ligne.PU, 2) & " = " & FormatNumber(Ligne.Total, 2) & " €"
+    End Function
+
+    ''' <summary>
+    ''' Shows the totals of an amount before tax: HT, the VAT at the rate TVA and TTC.
+    ''' </summary>
+    Public Sub AfficherTotaux(ByVal HT As Double, ByVal LabelHT As Label, ByVal LabelTVA As Label, ByVal LabelTTC As Label)
+        LabelHT.Text = "Total HTVA : " & FormatNumber(HT, 2) & " €"
+        LabelTVA.Text = "TVA (" & TVA & " %) : " & FormatNumber(MontantTva(HT), 2) & " €"
+        LabelTTC.Text = "Total TVAC : " & FormatNumber(HT + MontantTva(HT), 2) & " €"
+    End Sub
+
+    ''' <summary>
     ''' Saves an invoice (".fac") or a credit note (".ndc") for the client whose details RDataUC has
     ''' put in Fact. Invoices and credit notes share one counter, DerNumFact: the next number is
     ''' kept in Data.tsf and the document is logged in the client's .arc. Returns the number.

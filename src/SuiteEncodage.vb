@@ -14,7 +14,7 @@ Public Class SuiteEncodage
         ListLignes.Items.Clear()
         For Each Ligne In {EncodageTrv.Ligne1, EncodageTrv.Ligne2, EncodageTrv.Ligne3, EncodageTrv.Ligne4}
             If Trim(Ligne.Description) <> "" Then
-                ListLignes.Items.Add(Trim(Ligne.Reference) & " - " & Trim(Ligne.Description) & " : " & Ligne.Quantite & " x " & FormatNumber(Ligne.PU, 2) & " = " & FormatNumber(Ligne.Total, 2) & " €")
+                ListLignes.Items.Add(TexteLigne(Ligne))
                 Somme = Somme + Ligne.Total
             End If
         Next
