@@ -29,6 +29,9 @@ Public MustInherit Class Scenario
             Ui.Terminer()
         Finally
             Effacer()
+            ' A WebBrowser left to the finalizer shuts Mono's browser down for all: let that happen now, not in the next test.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End Try
     End Sub
 
