@@ -75,13 +75,6 @@ Public Class ClientsForm
         FileClose(1)
     End Sub
 
-    Private Sub Archiver(ByVal Texte As String)
-        NameFileArchive = DossierClient & "\" & TLibInt.Text & ".arc"
-        FileOpen(1, NameFileArchive, OpenMode.Append)
-        PrintLine(1, Date.Today & "-" & TimeString & " " & Texte)
-        FileClose(1)
-    End Sub
-
     Private Sub BtSauver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtSauver.Click
         Dim Verif As Boolean = False
         Dim NbreCli As Integer = 0
@@ -135,7 +128,7 @@ Public Class ClientsForm
             FileClose(1)
             FileOpen(1, DossierEncodage & "\" & TLibInt.Text & ".enc", OpenMode.Append)
             FileClose(1)
-            Archiver("Création du client : " & TLibInt.Text)
+            Archiver(TLibInt.Text, "Création du client : " & TLibInt.Text)
         Catch ex As Exception
             MsgBox("Création du client en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
             FileClose(1)
@@ -177,7 +170,7 @@ Public Class ClientsForm
         If Not ChampsValides() Then Exit Sub
         Try
             EcrireFiche(DataClient.NumCli)
-            Archiver("Modification du client : " & TLibInt.Text)
+            Archiver(TLibInt.Text, "Modification du client : " & TLibInt.Text)
         Catch ex As Exception
             MsgBox("Modification du client en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
             FileClose(1)
@@ -222,7 +215,7 @@ Public Class ClientsForm
 
         Kill(ListCli)
         Rename(ListTEMP, ListCli)
-        Archiver("Suppression du client : " & TLibInt.Text)
+        Archiver(TLibInt.Text, "Suppression du client : " & TLibInt.Text)
         MsgBox("Client détruit.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Version)
         GBClient.Visible = False
         ChargerListe()

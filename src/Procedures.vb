@@ -152,9 +152,16 @@ Module Procedures
         DerNumFact = Fact.NumFact
         EcrireData()
 
-        FileOpen(1, DossierClient & "\" & Client & ".arc", OpenMode.Append)
-        PrintLine(1, Date.Today & "-" & TimeString & " " & Libelle & " n° " & Fact.NumFact)
-        FileClose(1)
+        Archiver(Client, Libelle & " n° " & Fact.NumFact)
         Return Fact.NumFact
     End Function
+
+    ''' <summary>
+    ''' Adds a dated line to the client's .arc.
+    ''' </summary>
+    Public Sub Archiver(ByVal Client As String, ByVal Texte As String)
+        FileOpen(1, DossierClient & "\" & Client & ".arc", OpenMode.Append)
+        PrintLine(1, Date.Today & "-" & TimeString & " " & Texte)
+        FileClose(1)
+    End Sub
 End Module

@@ -30,9 +30,7 @@ Public Class SuiteEncodage
             LastRecord = (LOF(1) + TailleRecEncodage - 1) \ TailleRecEncodage
             FilePut(1, EncodageTrv, LastRecord + 1)
             FileClose(1)
-            FileOpen(1, NameFileArchive, OpenMode.Append)
-            PrintLine(1, Date.Today & "-" & TimeString & " Encodage du bordereau : " & EncodageTrv.AWB)
-            FileClose(1)
+            Archiver(NameCliChoisi, "Encodage du bordereau : " & EncodageTrv.AWB)
         Catch ex As Exception
             MsgBox("Erreur, l'encodage n'a pas pu être sauvé : " & Err.Description, MsgBoxStyle.Critical, Version)
             FileClose(1)
