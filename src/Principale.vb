@@ -54,9 +54,8 @@ Public Class Principale
             FileClose(1)
         Catch ex As Exception
         End Try
-        ' The licence file's creation day, as a day of the year (1–366); the trial period counts
-        ' from that day.
-        DateLicence = File.GetCreationTime(FileLic).Date.DayOfYear
+        ' The licence file's creation day; the trial period counts from that day.
+        DateLicence = File.GetCreationTime(FileLic).Date
 
         'Ouverture du fichier ListCli.
         ListCli = DossierClient & "\ListCli.tsf"
@@ -121,7 +120,7 @@ Public Class Principale
         If TypeDeVersion = "demo" Then
             ' Whole dates are compared, so the period runs across the turn of a year. Example: file
             ' created on 20 December gives the activation dialog from 5 January on.
-            If File.GetCreationTime(FileLic).Date.AddDays(15) < Date.Today Then
+            If DateLicence.AddDays(15) < Date.Today Then
                 Dim Fiche3 As New ProcedureActivationvb
                 Fiche3.ShowDialog()
             End If

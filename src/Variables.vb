@@ -110,7 +110,7 @@ Module Variables
     Public FileLic As String
     Public NomUtilisateur As String
     Public Code As String
-    Public DateLicence As Integer
+    Public DateLicence As Date
     Public CLiChoisiPourEncodage As String
     Public NameCliChoisi As String
 
