@@ -39,6 +39,7 @@ Public Class Options
     Private Sub BtCoor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtCoor.Click
         Dim Fiche As New Coor
         Fiche.ShowDialog()
+        Fiche.Dispose()
     End Sub
 
     ''' <summary>

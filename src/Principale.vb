@@ -234,6 +234,7 @@ Public Class Principale
                 End If
             End Try
         End If
+        Fiche.Dispose()
 
     End Sub
 
@@ -573,6 +574,7 @@ Sortie3:
     Private Sub TarifsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarifsToolStripMenuItem.Click
         Dim Fiche5 As New Tarifs
         Fiche5.ShowDialog()
+        Fiche5.Dispose()
     End Sub
 
     Private Sub EncodageDePrestationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncodageDePrestationsToolStripMenuItem.Click

@@ -43,4 +43,33 @@ Public Class OptionsTests
         Assert.Equal({"Nouvelle Société", "Rue Haute 1"}, Lignes("Default\Coor.tsf").Where(Function(L) L <> "").Take(2))
         Assert.Equal("Nouvelle Société", Utili.DenSoc)
     End Sub
+
+    <Fact>
+    Public Sub CoorEtTarifsSontLiberesUneFoisFermes()
+        Dim Fenetres As New List(Of Form)
+        Repondre("Non")
+        Sur(Of Coor)(
+            Sub(F)
+                Fenetres.Add(F)
+                Remplir(F, "Ma Société", "Rue Haute 1", "1000 Bruxelles", "Belgique")
+            End Sub)
+        Dim P As New Principale
+        P.Show()
+        Sur(Of Options)(Sub(F) F.BtCoor.PerformClick())
+        Sur(Of Coor)(
+            Sub(F)
+                Fenetres.Add(F)
+                F.Button1.PerformClick()
+            End Sub)
+        Sur(Of Options)(Sub(F) F.BtQuitter.PerformClick())
+        P.OptionsToolStripMenuItem.PerformClick()
+        Sur(Of Tarifs)(
+            Sub(F)
+                Fenetres.Add(F)
+                F.BtQuitter.PerformClick()
+            End Sub)
+        P.TarifsToolStripMenuItem.PerformClick()
+        Assert.Equal(3, Fenetres.Count)
+        Assert.All(Fenetres, Sub(F) Assert.True(F.IsDisposed))
+    End Sub
 End Class
