@@ -396,19 +396,20 @@ Public Class Principale
                 FileCopy(DossierFacture & "\" & NameFile, Destin & "\" & NameFile)
                 LBFacture.Items.Add(NameFile)
                 ' This loop has no exit condition. It ends when Dir() returns "" and FileCopy on
-                ' the bare folder path throws into the empty inner Catch.
+                ' the bare folder path throws into the inner Catch, which takes that error alone;
+                ' any other error goes to the outer Catch and shows NO.
                 Do
                     NameFile = Dir()
                     FileCopy(DossierFacture & "\" & NameFile, Destin & "\" & NameFile)
                     LBFacture.Items.Add(NameFile)
                 Loop
-            Catch
+            Catch When NameFile = ""
             End Try
 ' Reached directly when no file matches, so an empty folder still shows OK.
 SortieF:
             LabelOkFacture.Text = "OK"
         Catch ex As Exception
-            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Default peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Facture peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
             LabelOkFacture.Text = "NO"
             LabelOkFacture.ForeColor = Color.Red
         End Try
@@ -428,12 +429,12 @@ SortieF:
                     FileCopy(DossierFacture & "\" & NameFile, Destin & "\" & NameFile)
                     LBFacture.Items.Add(NameFile)
                 Loop
-            Catch
+            Catch When NameFile = ""
             End Try
 Sortie:
-            LabelOkFacture.Text = "OK"
+            If LabelOkFacture.Text <> "NO" Then LabelOkFacture.Text = "OK"
         Catch ex As Exception
-            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Default peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Facture peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
             LabelOkFacture.Text = "NO"
             LabelOkFacture.ForeColor = Color.Red
         End Try
@@ -453,12 +454,12 @@ Sortie:
                     FileCopy(DossierFacture & "\" & NameFile, Destin & "\" & NameFile)
                     LBFacture.Items.Add(NameFile)
                 Loop
-            Catch
+            Catch When NameFile = ""
             End Try
 Sortie3:
-            LabelOkFacture.Text = "OK"
+            If LabelOkFacture.Text <> "NO" Then LabelOkFacture.Text = "OK"
         Catch ex As Exception
-            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Default peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
+            MsgBox("Problème lors de la copie de backup des fichiers, le dossier Facture peut comporter des erreurs : " & Err.Description, MsgBoxStyle.Critical, Version)
             LabelOkFacture.Text = "NO"
             LabelOkFacture.ForeColor = Color.Red
         End Try
@@ -521,9 +522,11 @@ Sortie3:
                             End If
                         End If
                     Catch ex As Exception
-                        ' A failure on one client is reported and the loop moves on to the next
-                        ' client.
+                        ' A failure on one client is reported, its files are released and the
+                        ' partial tmp.arc dropped, and the loop moves on to the next client.
                         MsgBox("Problème lors de la tentative d'épuration du fichier : " & NameFile & ".arc ." & Err.Description, MsgBoxStyle.Exclamation, Version)
+                        FileClose(2, 3)
+                        File.Delete(DossierClient & "\tmp.arc")
                     End Try
                 Loop While Not EOF(1)
                 FileClose(1)

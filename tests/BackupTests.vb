@@ -31,10 +31,15 @@ Public Class BackupTests
         Dim Archive = Path.Combine(Dossier, "Clients", "Alpha.arc")
         File.WriteAllLines(Archive, Enumerable.Range(1, 1200).Select(Function(I) "ligne " & I))
         File.Delete(Path.Combine(Dossier, "Encodages", "Beta.enc"))
+        File.WriteAllText(Path.Combine(Dossier, "Facture", "1.fac"), "")
+        Directory.CreateDirectory(Path.Combine(Dossier, "Backup", "Facture"))
 
-        P.Close()
-        Assert.Equal({"OK", "OK", "NO", "OK"}, {P.LabelOkClients.Text, P.LabelOkTarifs.Text, P.LabelOkEncodages.Text, P.LabelOkDefault.Text})
-        Assert.StartsWith("Problème lors de la copie de backup des fichiers, le dossier Encodages peut comporter des erreurs", Textes.Single(Function(T) T.StartsWith("Problème")))
+        Using Verrou As New FileStream(Path.Combine(Dossier, "Backup", "Facture", "1.fac"), FileMode.Create, FileAccess.Write, FileShare.None)
+            P.Close()
+        End Using
+        Assert.Equal({"OK", "OK", "NO", "OK", "NO"}, {P.LabelOkClients.Text, P.LabelOkTarifs.Text, P.LabelOkEncodages.Text, P.LabelOkDefault.Text, P.LabelOkFacture.Text})
+        Assert.Equal({"Problème lors de la copie de backup des fichiers, le dossier Encodages", "Problème lors de la copie de backup des fichiers, le dossier Facture"},
+                     Textes.Where(Function(T) T.StartsWith("Problème")).Select(Function(T) T.Substring(0, T.IndexOf(" peut comporter des erreurs"))))
         Assert.Equal("Backup effectué, évitez de sortir de cette manière afin de pouvoir consulter les messages d'erreurs pouvant survenir lors du backup.", Dernier())
         Assert.Equal(1200, Lignes("Backup\Clients\Alpha.arc").Length)
         Dim Reste = Lignes("Clients\Alpha.arc")
