@@ -501,6 +501,8 @@ Public Class Tarifs
 
         CB.Visible = False
         BtAnnuler.Visible = False
+        BtTarifsGen.Enabled = True
+        BtTarifsPart.Enabled = True
     End Sub
 
     Private Sub BtDetruire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtDetruire.Click
@@ -549,6 +551,8 @@ Public Class Tarifs
         MsgBox("Tarif effacé.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Version)
         CB.Visible = False
         BtAnnuler.Visible = False
+        BtTarifsGen.Enabled = True
+        BtTarifsPart.Enabled = True
 
         If Not TarifName = TarifGen Then
             FileOpen(1, NameFileArchive, OpenMode.Append)

@@ -52,9 +52,13 @@ Public Class TarifsTests
                 F.ArticleStock.Text = "4"
                 F.ArticleRupture.Text = "1"
                 F.BtModifier.PerformClick()
+                Assert.Equal({True, True}, {F.BtTarifsGen.Enabled, F.BtTarifsPart.Enabled})
+                F.BtTarifsGen.PerformClick()
+                F.BtExistGen.PerformClick()
                 F.ListTarifs.SelectedItem = "ART2"
                 F.BtDetruire.PerformClick()
                 Assert.Equal({"ART1"}, F.ListTarifs.Items.Cast(Of String)())
+                Assert.Equal({True, True}, {F.BtTarifsGen.Enabled, F.BtTarifsPart.Enabled})
                 F.BtQuitter.PerformClick()
             End Sub)
         P.TarifsToolStripMenuItem.PerformClick()
