@@ -25,6 +25,7 @@ Public Class ChoixClientEncodage
                 FileClose(1)
             Catch ex As Exception
                 MsgBox("Accès au fichier ListCli.tsf en erreure : " & Err.Description, MsgBoxStyle.Critical, Version)
+                FileClose(1)
                 Exit Sub
             End Try
         End If

@@ -238,6 +238,7 @@ Public Class Encodage
                 FileClose(1)
             Catch Er2 As Exception
                 MsgBox("Erreur, impossible d'accéder au tarif général : " & Err.Description, MsgBoxStyle.Exclamation, Version)
+                FileClose(1)
                 ' A tariff that cannot be read ends the load here, so the billing lines and the
                 ' Informations group stay hidden.
                 Exit Sub
@@ -284,6 +285,7 @@ Public Class Encodage
                 FileClose(1)
             Catch Er2 As Exception
                 MsgBox("Erreur, impossible d'accéder au tarif particulier : " & Err.Description, MsgBoxStyle.Exclamation, Version)
+                FileClose(1)
                 Exit Sub
             End Try
 
@@ -496,6 +498,7 @@ Public Class Encodage
             FileClose(1)
         Catch Er2 As Exception
             MsgBox("Impossible d'ouvrir le fichier du tarif général : " & Err.Description, MsgBoxStyle.Exclamation, Version)
+            FileClose(1)
             Exit Sub
         End Try
 
@@ -550,6 +553,7 @@ Public Class Encodage
             FileClose(1)
         Catch Er2 As Exception
             MsgBox("Impossible d'ouvrir le fichier du tarif particulier : " & Err.Description, MsgBoxStyle.Exclamation, Version)
+            FileClose(1)
             Exit Sub
         End Try
 

@@ -63,6 +63,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As Exception
                 MsgBox("Accès au fichier ListCli.tsf en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
+                FileClose(1)
                 Exit Sub
             End Try
         End If
@@ -161,6 +162,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As Exception
                 MsgBox("Erreur, impossible d'accéder au tarif général : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+                FileClose(1)
                 Exit Sub
             End Try
 
@@ -201,6 +203,7 @@ Public Class Tarifs
             FileClose(1)
         Catch ex As Exception
             MsgBox("Accès au fichier ListCli.tsf en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
+            FileClose(1)
             Exit Sub
         End Try
 
@@ -233,6 +236,7 @@ Public Class Tarifs
             FileClose(1)
         Catch ex As Exception
             MsgBox("Accès au fichier ListCli.tsf en erreure : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Version)
+            FileClose(1)
             Exit Sub
         End Try
 
@@ -324,6 +328,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As System.Exception
                 MsgBox("Impossible d'ouvrir le fichier du tarif : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Global Fact1.0")
+                FileClose(1)
             End Try
         End If
 
@@ -351,6 +356,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As System.Exception
                 MsgBox("Impossible d'ouvrir le fichier des tarifs, les tarifs ne sont peut-être plus accessibles : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Global Fact1.0")
+                FileClose(1)
                 Exit Sub
             End Try
             MsgBox("Article sauvé dans le tarif.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Version)
@@ -416,6 +422,7 @@ Public Class Tarifs
             FileClose(1)
         Catch ex As Exception
             MsgBox("Impossible d'ouvrir le fichier du tarif général : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+            FileClose(1)
             Exit Sub
         End Try
     End Sub
@@ -484,6 +491,7 @@ Public Class Tarifs
             FileClose(1)
         Catch ex As Exception
             MsgBox("Erreur lors de la modification des tarifs, ceux-ci ne sont plus acccessibles." & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+            FileClose(1, 2)
             Exit Sub
         End Try
 
@@ -543,6 +551,7 @@ Public Class Tarifs
             FileClose(1)
         Catch ex As Exception
             MsgBox("Erreur lors de la modification des tarifs, ceux-ci ne sont plus acccessibles." & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+            FileClose(1, 2)
             Exit Sub
         End Try
 
@@ -600,6 +609,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As Exception
                 MsgBox("Erreur, impossible d'accéder au tarif : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+                FileClose(1)
                 Exit Sub
             End Try
 
@@ -683,6 +693,7 @@ Public Class Tarifs
                 FileClose(1)
             Catch ex As Exception
                 MsgBox("Erreur, impossible d'accéder au tarif de ce client : " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
+                FileClose(1)
                 Exit Sub
             End Try
         End If
