@@ -93,6 +93,7 @@ Public Class Coor
             EtatCoor = True
         Catch Except As Exception
             MsgBox("Création du fichier Coor.tsf en erreure : " & Err.Description, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, Version)
+            FileClose(1)
             EtatCoor = False
         End Try
         ' The form closes whether the save succeeded or failed; EtatCoor records which.
@@ -107,21 +108,21 @@ Public Class Coor
 
     ''' <summary>
     ''' Closes without storing or saving any edits. EtatCoor is only True when the four fields
-    ''' required by Button1 are all non-empty.
+    ''' required by Button1 are all non-empty in the stored details (Utili), not in the boxes.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim Inclusion As Byte = 0
-        If TDenSoc.Text.Length = 0 Then
+        If Len(Utili.DenSoc) = 0 Then
             Inclusion = Inclusion + 1
         End If
-        If TAdresse1.Text.Length = 0 Then
+        If Len(Utili.Adresse1) = 0 Then
             Inclusion = Inclusion + 1
 
         End If
-        If TAdresse2.Text.Length = 0 Then
+        If Len(Utili.Adresse2) = 0 Then
             Inclusion = Inclusion + 1
         End If
-        If TPays.Text.Length = 0 Then
+        If Len(Utili.Pays) = 0 Then
             Inclusion = Inclusion + 1
 
         End If
