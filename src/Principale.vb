@@ -7,7 +7,7 @@ Public Class Principale
     ''' </summary>
     Dim Espion As Boolean = False
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Principale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Fiche As New Coor
         Dim Fiche2 As Splash
 
@@ -550,7 +550,7 @@ Sortie3:
     ''' Any close not started from the Quitter menu (for example the window's close box) backs up
     ''' here. Espion is set first so this runs only once.
     ''' </summary>
-    Private Sub Principale_Closing1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Principale_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Espion = False Then
             Espion = True
             Backup()
@@ -570,40 +570,40 @@ Sortie3:
     End Sub
 
     Private Sub ClientToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientToolStripMenuItem.Click
-        Dim Fiche5 As New ClientsForm
-        Fiche5.ShowDialog()
+        Dim Fiche As New ClientsForm
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub TarifsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarifsToolStripMenuItem.Click
-        Dim Fiche5 As New Tarifs
-        Fiche5.ShowDialog()
-        Fiche5.Dispose()
+        Dim Fiche As New Tarifs
+        Fiche.ShowDialog()
+        Fiche.Dispose()
     End Sub
 
     Private Sub EncodageDePrestationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncodageDePrestationsToolStripMenuItem.Click
-        Dim Fiche5 As New ChoixClientEncodage
-        Fiche5.ShowDialog()
+        Dim Fiche As New ChoixClientEncodage
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub FacturationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FacturationToolStripMenuItem.Click
-        Dim Fiche5 As New Facture
-        Fiche5.ShowDialog()
+        Dim Fiche As New Facture
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub NotesDeCréditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesDeCréditToolStripMenuItem.Click
-        Dim Fiche5 As New NoteC
-        Fiche5.ShowDialog()
+        Dim Fiche As New NoteC
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
-        Dim Fiche5 As New Options
-        Fiche5.ShowDialog()
+        Dim Fiche As New Options
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub AideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AideToolStripMenuItem.Click
-        Dim Fiche5 As New Aide
+        Dim Fiche As New Aide
         AidePos = "http://www.fictisoft.example/gf/aide/aide.html"
-        Fiche5.ShowDialog()
+        Fiche.ShowDialog()
     End Sub
 
     Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
