@@ -16,17 +16,15 @@ Public Class Options
     ''' </summary>
     Private Sub BtTva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtTva.Click
         Dim NewTVA As String
-        Dim Temp As Double
 
         NewTVA = InputBox("Nouveau taux de TVA : ", Version, TVA)
         NewTVA = Replace(NewTVA, ".", ",")
         Try
-            Temp = CDbl(NewTVA)
+            TVA = CDbl(NewTVA)
         Catch ex As Exception
             MsgBox("Les informations mentionnées ne sont pas des chiffres, le taux de TVA n'a pas été modifié.", MsgBoxStyle.Critical, Version)
             Exit Sub
         End Try
-        TVA = Temp
         Try
             EcrireData()
         Catch ex As Exception

@@ -141,7 +141,6 @@ Public Class Principale
             Reponse = MsgBox("Le taux de TVA par défaut est fixé à 21%, désirez-vous le modifier?", MsgBoxStyle.YesNo, Version)
             If Reponse = vbYes Then
                 Dim NewTVA As String
-                Dim Temp As Double
                 NewTVA = InputBox("Nouveau taux de TVA : ", Version)
                 ' InputBox also returns an empty string on Cancel, so cancelling sets the rate to
                 ' 0.
@@ -153,12 +152,11 @@ Public Class Principale
                     ' sets the rate to 0.
                     NewTVA = Replace(NewTVA, ".", ",")
                     Try
-                        Temp = NewTVA
+                        TauxTVA = NewTVA
                     Catch ex As Exception
                         MsgBox("Les informations mentionnées ne sont pas des chiffres, le taux de TVA est maintenant fixé à 0%, vous pouvez le modifier dans les menus 'Options' => 'Options' => 'Taux de TVA'.", MsgBoxStyle.Critical, Version)
-                        Temp = 0
+                        TauxTVA = 0
                     End Try
-                    TauxTVA = Temp
                 End If
             End If
 
@@ -189,7 +187,7 @@ Public Class Principale
         TailleRecEncodage = Len(EncodageTrv)
 
         'Définir la date du jour.
-        DateActuelle = FormatDateTime(Date.Today, DateFormat.ShortDate)
+        DateActuelle = Date.Today
 
         'Si Fichier coor est vide alors demande les coor.
         If FileLen(CoorUtil) = 0 Then
