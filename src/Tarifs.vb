@@ -118,7 +118,7 @@ Public Class Tarifs
 
     Private Sub BtExistGen_Click(ByVal sender As System.Object, _
    ByVal e As System.EventArgs) Handles BtExistGen.Click
-        Dim Varaient As Integer = 0
+        Dim NbreArticles As Integer = 0
         ' Existing records are opened on their key, so LibIntTarif stays disabled until a new
         ' article is started.
         LibIntTarif.Enabled = False
@@ -156,7 +156,7 @@ Public Class Tarifs
                     LineInput(1)
                     If LInfoTarifs.Etat = True Then
                         ListTarifs.Items.Add(LInfoTarifs.LibInt)
-                        Varaient += 1
+                        NbreArticles += 1
                     End If
                 Loop While EOF(1) = False
                 FileClose(1)
@@ -168,7 +168,7 @@ Public Class Tarifs
 
             ' A file that holds only deleted records lists nothing and is treated like an empty
             ' one.
-            If Varaient = 0 Then
+            If NbreArticles = 0 Then
                 MsgBox("Le tarif général est vide.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
                 GBListe.Visible = False
                 BtTarifsGen.Enabled = True
@@ -412,7 +412,6 @@ Public Class Tarifs
                 If LInfoTarifs.LibInt = ListTarifs.SelectedItem Then
                     LibIntTarif.Text = LInfoTarifs.LibInt
                     ArticleTarif.Text = LInfoTarifs.Article
-                    PrixArticleTarif.Text = LInfoTarifs.Prix
                     PrixArticleTarif.Text = FormatNumber(LInfoTarifs.Prix, 2)
                     ArticleStock.Text = LInfoTarifs.Stock
                     ArticleRupture.Text = LInfoTarifs.Rupture
@@ -577,7 +576,7 @@ Public Class Tarifs
         ArticleRupture.Text = ""
 
         ' recharger la LISTE
-        Dim Varaient As Integer = 0
+        Dim NbreArticles As Integer = 0
         ' The list is rebuilt from the file so that the deleted label leaves ListTarifs.
         ListTarifs.Items.Clear()
 
@@ -603,7 +602,7 @@ Public Class Tarifs
                     LineInput(1)
                     If LInfoTarifs.Etat = True Then
                         ListTarifs.Items.Add(LInfoTarifs.LibInt)
-                        Varaient += 1
+                        NbreArticles += 1
                     End If
                 Loop While EOF(1) = False
                 FileClose(1)
@@ -615,7 +614,7 @@ Public Class Tarifs
 
             ' Once the last active record is deleted, the panels close and the user goes back to
             ' the choice of tariff.
-            If Varaient = 0 Then
+            If NbreArticles = 0 Then
                 MsgBox("Le tarif est vide.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
                 GBListe.Visible = False
                 BtTarifsGen.Enabled = True
@@ -639,15 +638,15 @@ Public Class Tarifs
         ArticleRupture.Text = ""
         ' Choix is set by BtNouveauPart_Click or BtExistPart_Click. With any other value, picking
         ' a customer only changes the paths and clears the fields.
-        If Choix = "Existant" Then BtExist2()
-        If Choix = "Nouveau" Then BtNouveau2()
+        If Choix = "Existant" Then ExistantPart()
+        If Choix = "Nouveau" Then NouveauPart()
     End Sub
 
     ''' <summary>
     ''' Same screen as BtNouveauGen_Click, opened once a customer is picked; CB_SelectedIndexChanged
     ''' has already cleared the fields.
     ''' </summary>
-    Private Sub BtNouveau2()
+    Private Sub NouveauPart()
         LibIntTarif.Enabled = True
         BtExistPart.Visible = False
         BtNouveauPart.Visible = False
@@ -662,8 +661,8 @@ Public Class Tarifs
     ''' <summary>
     ''' Same listing as BtExistGen_Click, but on the tariff file of the customer picked in CB.
     ''' </summary>
-    Private Sub BtExist2()
-        Dim Varaient As Integer = 0
+    Private Sub ExistantPart()
+        Dim NbreArticles As Integer = 0
 
         LibIntTarif.Enabled = False
         BtExistPart.Visible = False
@@ -674,7 +673,7 @@ Public Class Tarifs
         Dim LInfoTarifs As StructTarifs
 
         If FileLen(TarifName) = 0 Then ''Fichier vide.
-            Varaient = 0
+            NbreArticles = 0
         Else
             Try
                 FileOpen(1, TarifName, OpenMode.Input, OpenAccess.Read) ''Ouvert pour LECTURE
@@ -687,7 +686,7 @@ Public Class Tarifs
                     LineInput(1)
                     If LInfoTarifs.Etat = True Then
                         ListTarifs.Items.Add(LInfoTarifs.LibInt)
-                        Varaient += 1
+                        NbreArticles += 1
                     End If
                 Loop While EOF(1) = False
                 FileClose(1)
@@ -698,7 +697,7 @@ Public Class Tarifs
             End Try
         End If
 
-        If Varaient = 0 Then
+        If NbreArticles = 0 Then
             MsgBox("Le tarif de ce client est vide.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Version)
             GBListe.Visible = False
             BtTarifsGen.Enabled = True
