@@ -1,11 +1,11 @@
 Public Class Encodage
 
     Private Sub ButLigne3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButLigne3.Click
-        Dim Error3 As Boolean
+        Dim Erreur As Boolean
         Dim Value1 As Double
         Dim Value As String
-        Dim erreur3 As Exception
-        Dim erreur4 As Exception
+        Dim ErreurQuantite As Exception
+        Dim ErreurPrix As Exception
 
 
         If Me.TBDes1.TextLength = 0 Or Me.TBDes2.TextLength = 0 Then
@@ -15,89 +15,89 @@ Public Class Encodage
 
             Do
                 Me.TBDes3.Text = InputBox("Description :", "Introduisez la description.", Me.TBDes3.Text)
-                Error3 = False
+                Erreur = False
                 If Me.TBDes3.TextLength = 0 Then
                     MsgBox("La description doit contenir une information.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End If
 
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Do 'Quantité
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Quantité :", "Introduisez la quantité.", Me.TBQ3.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur3
+                Catch ErreurQuantite
                     MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBQ3.Text = Value1
 
             Do
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Prix unitaire :", "Introduisez le prix unitaire.", Me.TBPu3.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur4
+                Catch ErreurPrix
                     MsgBox("Le prix unitaire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
 
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBPu3.Text = FormatNumber(Value1, 2)
             Me.TBT3.Text = FormatNumber(CDbl(Me.TBPu3.Text) * CDbl(Me.TBQ3.Text), 2)
         End If
     End Sub
 
-    Private Sub ButLigne2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButLigne2.Click
-        Dim Error3 As Boolean
+    Private Sub ButLigne2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButLigne2.Click
+        Dim Erreur As Boolean
         Dim Value1 As Double
         Dim Value As String
-        Dim erreur3 As Exception
-        Dim erreur4 As Exception
+        Dim ErreurQuantite As Exception
+        Dim ErreurPrix As Exception
         If Me.TBDes1.TextLength = 0 Then
             MsgBox("Il faut débuter par la ligne précédente.", MsgBoxStyle.Information, Version)
         Else
             Me.TBRef2.Text = InputBox("Réfèrence :", "Introduisez la réfèrence.", Me.TBRef2.Text)
             Do
                 Me.TBDes2.Text = InputBox("Description :", "Introduisez la description.", Me.TBDes2.Text)
-                Error3 = False
+                Erreur = False
                 If Me.TBDes2.TextLength = 0 Then
                     MsgBox("La description doit contenir une information.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End If
-            Loop Until Error3 = False
+            Loop Until Erreur = False
             Do 'Quantité
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Quantité :", "Introduisez la quantité.", Me.TBQ2.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur3
+                Catch ErreurQuantite
                     MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBQ2.Text = Value1
             Do
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Prix unitaire :", "Introduisez le prix unitaire.", Me.TBPu2.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur4
+                Catch ErreurPrix
                     MsgBox("Le prix unitaire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
 
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBPu2.Text = FormatNumber(Value1, 2)
             Me.TBT2.Text = FormatNumber(CDbl(Me.TBPu2.Text) * CDbl(Me.TBQ2.Text), 2)
@@ -105,11 +105,11 @@ Public Class Encodage
     End Sub
 
     Private Sub ButLigne4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButLigne4.Click
-        Dim Error3 As Boolean
+        Dim Erreur As Boolean
         Dim Value1 As Double
         Dim Value As String
-        Dim erreur3 As Exception
-        Dim erreur4 As Exception
+        Dim ErreurQuantite As Exception
+        Dim ErreurPrix As Exception
 
         If Me.TBDes1.TextLength = 0 Or Me.TBDes2.TextLength = 0 Or Me.TBDes3.TextLength = 0 Then
             MsgBox("Il faut débuter par la ligne précédente.", MsgBoxStyle.Information, Version)
@@ -118,39 +118,39 @@ Public Class Encodage
 
             Do
                 Me.TBDes4.Text = InputBox("Description :", "Introduisez la description.", Me.TBDes4.Text)
-                Error3 = False
+                Erreur = False
                 If Me.TBDes4.TextLength = 0 Then
                     MsgBox("La description doit contenir une information.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End If
 
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Do 'Quantité
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Quantité :", "Introduisez la quantité.", Me.TBQ4.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur3
+                Catch ErreurQuantite
                     MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBQ4.Text = Value1
 
             Do
                 Try 'voir si on peut convertir
-                    Error3 = False
+                    Erreur = False
                     Value = InputBox("Prix unitaire :", "Introduisez le prix unitaire.", Me.TBPu4.Text)
                     Value = Value.Replace(".", ",")
                     Value1 = CDbl(Value)
-                Catch erreur4
+                Catch ErreurPrix
                     MsgBox("Le prix unitaire est invalide.", MsgBoxStyle.Exclamation, Version)
-                    Error3 = True
+                    Erreur = True
                 End Try
-            Loop Until Error3 = False
+            Loop Until Erreur = False
 
             Me.TBPu4.Text = FormatNumber(Value1, 2)
             Me.TBT4.Text = FormatNumber(CDbl(Me.TBPu4.Text) * CDbl(Me.TBQ4.Text), 2)
@@ -197,7 +197,7 @@ Public Class Encodage
             End Try
 
             ' A date later than today is refused and the prompt repeats.
-            If Value > CDate(Today) Then
+            If Value > Today Then
                 MsgBox("Date non valide, vous ne pouvez pas encoder une prestation future.", MsgBoxStyle.Information, Version)
                 DateOk = False
             End If
@@ -333,37 +333,37 @@ Public Class Encodage
 
     Private Sub ButLigne1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButLigne1.Click
         Me.TBRef1.Text = InputBox("Réfèrence :", "Introduisez la réfèrence.", Me.TBRef1.Text)
-        Dim Error3 As Boolean
+        Dim Erreur As Boolean
         Dim Value1 As Double
         Dim Value As String
-        Dim erreur3 As Exception
-        Dim erreur4 As Exception
+        Dim ErreurQuantite As Exception
+        Dim ErreurPrix As Exception
 
         Do
             Me.TBDes1.Text = InputBox("Description :", "Introduisez la description.", Me.TBDes1.Text)
-            Error3 = False
+            Erreur = False
             ' Cancelling returns an empty string, which fails this check, so the prompt repeats
             ' until a description is given.
             If Me.TBDes1.TextLength = 0 Then
                 MsgBox("La description doit contenir une information.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End If
 
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         Do 'Quantité
             Try 'voir si on peut convertir
-                Error3 = False
+                Erreur = False
                 Value = InputBox("Quantité :", "Introduisez la quantité.", Me.TBQ1.Text)
                 ' Turns a typed point into a comma, so "2.5" reads as 2,5 under the comma decimal
                 ' separator that the "0,00" defaults assume.
                 Value = Value.Replace(".", ",")
                 Value1 = CDbl(Value)
-            Catch erreur3
+            Catch ErreurQuantite
                 MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End Try
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         ' The quantity is kept as parsed, without rounding; zero and negative values are accepted
         ' on manual lines.
@@ -371,16 +371,16 @@ Public Class Encodage
 
         Do
             Try 'voir si on peut convertir
-                Error3 = False
+                Erreur = False
                 Value = InputBox("Prix unitaire :", "Introduisez le prix unitaire.", Me.TBPu1.Text)
                 Value = Value.Replace(".", ",")
                 Value1 = CDbl(Value)
-            Catch erreur4
+            Catch ErreurPrix
                 MsgBox("Le prix unitaire est invalide.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End Try
 
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         Me.TBPu1.Text = FormatNumber(Value1, 2)
         ' The total is computed from the price after it was rounded to two decimals, so it matches
@@ -489,8 +489,7 @@ Public Class Encodage
                 If TT.LibInt = LBTg.SelectedItem Then
                     Me.LibIntTarif.Text = TT.LibInt
                     Me.ArticleTarif.Text = TT.Article
-                    Me.PrixArticleTarif.Text = TT.Prix
-                    Me.PrixArticleTarif.Text = FormatCurrency(Me.PrixArticleTarif.Text)
+                    Me.PrixArticleTarif.Text = FormatCurrency(TT.Prix)
                     Exit Do
                 End If
             Loop Until EOF(1)
@@ -544,8 +543,7 @@ Public Class Encodage
                 If TT.LibInt = LBTp.SelectedItem Then
                     Me.LibIntTarif.Text = TT.LibInt
                     Me.ArticleTarif.Text = TT.Article
-                    Me.PrixArticleTarif.Text = TT.Prix
-                    Me.PrixArticleTarif.Text = FormatCurrency(Me.PrixArticleTarif.Text)
+                    Me.PrixArticleTarif.Text = FormatCurrency(TT.Prix)
                     Exit Do
                 End If
             Loop Until EOF(1)
@@ -574,7 +572,7 @@ Public Class Encodage
         'demander la quantité
         'utiliser le libellé et le descriptif repris sur le tarif ( pouvant les modifier si on le désire )
 
-        Dim DateOk As Boolean = False
+        Dim Erreur As Boolean = False
         Dim Value As String
         Dim Quantite As Double
         Dim ref As String
@@ -583,16 +581,15 @@ Public Class Encodage
         'quantite
         Do
             Try
-                ' DateOk serves here as the error flag: the loop repeats while it is True.
-                DateOk = False
+                Erreur = False
                 Value = InputBox("Quantité :", "Introduisez la quantité.", "1")
                 Value = Value.Replace(".", ",")
                 Quantite = CDbl(Value)
             Catch
                 MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                DateOk = True
+                Erreur = True
             End Try
-        Loop Until DateOk = False
+        Loop Until Erreur = False
 
         ' Zero and negative quantities are refused and the panel stays open, so the user can try
         ' again or cancel.
@@ -615,8 +612,7 @@ Public Class Encodage
                 Me.TBQ1.Text = Quantite
                 ' The total uses the price already rounded to two decimals. Example: a price of
                 ' 2,499 shows as 2,50 and a quantity of 3 gives 7,50.
-                Me.TBT1.Text = CDbl(Me.TBPu1.Text) * Quantite
-                Me.TBT1.Text = FormatNumber(Me.TBT1.Text, 2)
+                Me.TBT1.Text = FormatNumber(CDbl(Me.TBPu1.Text) * Quantite, 2)
 
             ElseIf Me.TBDes2.TextLength = 0 Then
                 'si ligne 2
@@ -624,8 +620,7 @@ Public Class Encodage
                 Me.TBDes2.Text = Desc
                 Me.TBPu2.Text = FormatNumber(TT.Prix, 2)
                 Me.TBQ2.Text = Quantite
-                Me.TBT2.Text = CDbl(Me.TBPu2.Text) * Quantite
-                Me.TBT2.Text = FormatNumber(Me.TBT2.Text, 2)
+                Me.TBT2.Text = FormatNumber(CDbl(Me.TBPu2.Text) * Quantite, 2)
 
             ElseIf Me.TBDes3.TextLength = 0 Then
                 'si ligne 3
@@ -633,8 +628,7 @@ Public Class Encodage
                 Me.TBDes3.Text = Desc
                 Me.TBPu3.Text = FormatNumber(TT.Prix, 2)
                 Me.TBQ3.Text = Quantite
-                Me.TBT3.Text = CDbl(Me.TBPu3.Text) * Quantite
-                Me.TBT3.Text = FormatNumber(Me.TBT3.Text, 2)
+                Me.TBT3.Text = FormatNumber(CDbl(Me.TBPu3.Text) * Quantite, 2)
 
             ElseIf Me.TBDes4.TextLength = 0 Then
                 'si ligne 4
@@ -642,8 +636,7 @@ Public Class Encodage
                 Me.TBDes4.Text = Desc
                 Me.TBPu4.Text = FormatNumber(TT.Prix, 2)
                 Me.TBQ4.Text = Quantite
-                Me.TBT4.Text = CDbl(Me.TBPu4.Text) * Quantite
-                Me.TBT4.Text = FormatNumber(Me.TBT4.Text, 2)
+                Me.TBT4.Text = FormatNumber(CDbl(Me.TBPu4.Text) * Quantite, 2)
 
             Else
                 'sinon ajouter le message : plus d'emplacement disponible
