@@ -111,22 +111,22 @@ Public Class Coor
     ''' required by Button1 are all non-empty in the stored details (Utili), not in the boxes.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim Inclusion As Byte = 0
+        Dim Manquants As Byte = 0
         If Len(Utili.DenSoc) = 0 Then
-            Inclusion = Inclusion + 1
+            Manquants = Manquants + 1
         End If
         If Len(Utili.Adresse1) = 0 Then
-            Inclusion = Inclusion + 1
+            Manquants = Manquants + 1
 
         End If
         If Len(Utili.Adresse2) = 0 Then
-            Inclusion = Inclusion + 1
+            Manquants = Manquants + 1
         End If
         If Len(Utili.Pays) = 0 Then
-            Inclusion = Inclusion + 1
+            Manquants = Manquants + 1
 
         End If
-        If Inclusion <> 0 Then
+        If Manquants <> 0 Then
             EtatCoor = False
         Else
             EtatCoor = True
