@@ -55,7 +55,7 @@ Public Class NoteC
     ''' </summary>
     Private Sub BtAjouter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtAjouter.Click
         Dim Ligne As StructPreEncodage
-        Dim Error3 As Boolean
+        Dim Erreur As Boolean
         Dim Value As String
 
         If Lignes.Count >= NbreLigneSurFacture Then
@@ -66,36 +66,36 @@ Public Class NoteC
         Ligne.Reference = InputBox("Réfèrence :", "Introduisez la réfèrence.", "")
         Do
             Ligne.Description = InputBox("Description :", "Introduisez la description.", "")
-            Error3 = False
+            Erreur = False
             If Ligne.Description.Length = 0 Then
                 MsgBox("La description doit contenir une information.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End If
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         Do 'Quantité
             Try 'voir si on peut convertir
-                Error3 = False
+                Erreur = False
                 Value = InputBox("Quantité :", "Introduisez la quantité.", "0")
                 Value = Value.Replace(".", ",")
                 Ligne.Quantite = CDbl(Value)
             Catch
                 MsgBox("La quantité introduire est invalide.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End Try
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         Do
             Try 'voir si on peut convertir
-                Error3 = False
+                Erreur = False
                 Value = InputBox("Prix unitaire :", "Introduisez le prix unitaire.", "0,00")
                 Value = Value.Replace(".", ",")
                 Ligne.PU = Math.Round(CDbl(Value), 2, MidpointRounding.AwayFromZero)
             Catch
                 MsgBox("Le prix unitaire est invalide.", MsgBoxStyle.Exclamation, Version)
-                Error3 = True
+                Erreur = True
             End Try
-        Loop Until Error3 = False
+        Loop Until Erreur = False
 
         Ligne.Total = Math.Round(Ligne.PU * Ligne.Quantite, 2, MidpointRounding.AwayFromZero)
         Lignes.Add(Ligne)
